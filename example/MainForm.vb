@@ -11,7 +11,7 @@ Public Class MainForm
     Public Sub New(ByVal localizationService As ILocalizationService)
         Controls.Add(btnOk)
         _resources = New LTCompentResourceManager(GetType(MainForm), localizationService)
-        _resources.ApplyResources(btnOk, "btnOk", localizationService.CurrentCulture)
+        ApplyResources(localizationService.CurrentCulture)
     End Sub
 
     Public Sub ApplyResources(ByVal culture As CultureInfo)
