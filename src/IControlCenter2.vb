@@ -194,6 +194,6 @@ Public Interface IControlCenter2
     '''   scheduled in the background.
     ''' </returns>
     <SuppressMessage("Microsoft.Naming", "CA1709", MessageId:="get", Justification:="Unable to change - will break compatibility.")>
-    Function getFile(computerId As Integer, fileName As Integer) As Byte()
+    Function getFile(computerId As Integer, fileName As String) As Byte()
 
 End Interface
