@@ -37,8 +37,8 @@ Public Class LTCompentResourceManager
         If (Not String.IsNullOrEmpty(resourceName)) Then
             ' The base name is the resource name without its ".resources" extension, e.g.
             ' "A.LocalizationResources.resources" gives "A.LocalizationResources". It is looked up
-            ' in the entry assembly, not in the assembly of the given type.
-            _internalLocalizationResourceManager = New System.Resources.ResourceManager(System.IO.Path.GetFileNameWithoutExtension(resourceName), System.Reflection.Assembly.GetEntryAssembly())
+            ' in the assembly of the given type, where it was found.
+            _internalLocalizationResourceManager = New System.Resources.ResourceManager(System.IO.Path.GetFileNameWithoutExtension(resourceName), type.Assembly)
         End If
         _category = type.FullName
         ' The category is the type's full name with the leading "LTClient." cut off, e.g.
@@ -97,8 +97,8 @@ Public Class LTCompentResourceManager
             Dim internalGetResourceSetMethod = GetType(System.Resources.ResourceManager).GetMethod("InternalGetResourceSet", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance, Nothing, New Type() {GetType(System.Globalization.CultureInfo), GetType(Boolean), GetType(Boolean)}, Nothing)
             Dim cultureSet = New CompoundResourceReader()
             If Not _internalLocalizationResourceManager Is Nothing Then
-                ' Any failure reading the localization file, including duplicate or too-short keys
-                ' from the filter below, is ignored. The component resources and service strings
+                ' Any failure reading the localization file, including duplicate keys from the
+                ' filter below, is ignored. The component resources and service strings
                 ' are still appended.
                 Try
                     cultureSet.Append(Me.GetValuesForCategoryFromResourceSet(TryCast(internalGetResourceSetMethod.Invoke(_internalLocalizationResourceManager, New Object() {culture, createIfNotExists, tryParents}), System.Resources.ResourceSet)))
@@ -123,8 +123,8 @@ Public Class LTCompentResourceManager
     End Function
 
     ''' <summary>
-    ''' Keeps only keys that start with the category, ignoring case, and removes the category plus
-    ''' one separator character. For example, with category "Forms.Main", the key
+    ''' Keeps only keys that start with the category and a ".", ignoring case, and removes both.
+    ''' For example, with category "Forms.Main", the key
     ''' "Forms.Main.btnOk.Text" becomes "btnOk.Text". Two keys that become equal after stripping
     ''' make Add throw.
     ''' </summary>
@@ -133,7 +133,7 @@ Public Class LTCompentResourceManager
         Dim resourceEnumerator = resourceSet.GetEnumerator()
         While resourceEnumerator.MoveNext()
             Dim ThisEntryKey = DirectCast(resourceEnumerator.Current, System.Collections.DictionaryEntry)
-            If (ThisEntryKey.Key.ToString().StartsWith(_category, StringComparison.InvariantCultureIgnoreCase)) Then
+            If (ThisEntryKey.Key.ToString().StartsWith(_category & ".", StringComparison.InvariantCultureIgnoreCase)) Then
                 resources.Add(ThisEntryKey.Key.ToString().Remove(0, _category.Length + 1), ThisEntryKey.Value)
             End If
         End While
