@@ -50,8 +50,8 @@ Public Class LTCompentResourceManager
         _localizationService = localizationService
         ' Removing before adding leaves exactly one subscription for this instance, so a culture
         ' change reapplies resources once.
-        RemoveHandler _localizationService.CultureChanged, AddressOf CultureChnagedHandler
-        AddHandler _localizationService.CultureChanged, AddressOf CultureChnagedHandler
+        RemoveHandler _localizationService.CultureChanged, AddressOf CultureChangedHandler
+        AddHandler _localizationService.CultureChanged, AddressOf CultureChangedHandler
         ' Replaces the base class cache. InternalGetResourceSet reads and fills it, keyed by
         ' culture name.
         ResourceSets = New System.Collections.Hashtable()
@@ -146,7 +146,7 @@ Public Class LTCompentResourceManager
     ''' </summary>
     ''' <param name="sender">The sender.</param>
     ''' <param name="e">The <see cref="EvvaLin.Interfaces.Localization.CultureEventArgs" /> instance containing the event data.</param>
-    Private Sub CultureChnagedHandler(ByVal sender As Object, ByVal e As CultureEventArgs)
+    Private Sub CultureChangedHandler(ByVal sender As Object, ByVal e As CultureEventArgs)
         ' Only the first registered object is checked. If it is not a Control, layout is not
         ' suspended at all.
         Dim searchControl As Control = Nothing
@@ -183,7 +183,7 @@ Public Class LTCompentResourceManager
                 If _localizationService IsNot Nothing Then
                     ' While subscribed, the service's event holds a reference to this instance and
                     ' keeps it and its registered controls alive.
-                    RemoveHandler _localizationService.CultureChanged, AddressOf CultureChnagedHandler
+                    RemoveHandler _localizationService.CultureChanged, AddressOf CultureChangedHandler
                 End If
             End If
         End If
