@@ -119,7 +119,7 @@ Public Class LTCompentResourceManager
         End If
         ' The key cannot already be present here because of the cache check at the top.
         ResourceSets.Add(culture.Name, result)
-        Return CType(result, ResourceSet)
+        Return result
     End Function
 
     ''' <summary>
@@ -132,9 +132,9 @@ Public Class LTCompentResourceManager
         Dim resources = New Dictionary(Of Object, Object)()
         Dim resourceEnumerator = resourceSet.GetEnumerator()
         While resourceEnumerator.MoveNext()
-            Dim ThisEntryKey = DirectCast(resourceEnumerator.Current, System.Collections.DictionaryEntry)
-            If (ThisEntryKey.Key.ToString().StartsWith(_category & ".", StringComparison.InvariantCultureIgnoreCase)) Then
-                resources.Add(ThisEntryKey.Key.ToString().Remove(0, _category.Length + 1), ThisEntryKey.Value)
+            Dim entry = DirectCast(resourceEnumerator.Current, System.Collections.DictionaryEntry)
+            If (entry.Key.ToString().StartsWith(_category & ".", StringComparison.InvariantCultureIgnoreCase)) Then
+                resources.Add(entry.Key.ToString().Remove(0, _category.Length + 1), entry.Value)
             End If
         End While
         Return resources
