@@ -30,18 +30,15 @@ Namespace Classes.Metrics
 		''' The walkLimit default of -1 matches the constructor's default.
 		''' </summary>
 		Public Shared Function CreateSnmpWalkInstruction(oid As String, Optional walkLimit As Integer = -1) As DataGatherInstruction
-			Dim tmpReturnInstruction As New DataGatherInstruction With {.InstructionType = IDataGatherInstruction.InstructionTypes.SnmpWalk, .SnmpOid = oid, .SnmpWalkLimit = walkLimit}
-			Return tmpReturnInstruction
+			Return New DataGatherInstruction With {.InstructionType = IDataGatherInstruction.InstructionTypes.SnmpWalk, .SnmpOid = oid, .SnmpWalkLimit = walkLimit}
 		End Function
 
 		Public Shared Function CreateSnmpGetInstruction(oid As String) As DataGatherInstruction
-			Dim tmpReturnInstruction As New DataGatherInstruction With {.InstructionType = IDataGatherInstruction.InstructionTypes.SnmpGet, .SnmpOid = oid}
-			Return tmpReturnInstruction
+			Return New DataGatherInstruction With {.InstructionType = IDataGatherInstruction.InstructionTypes.SnmpGet, .SnmpOid = oid}
 		End Function
 
 		Public Shared Function CreateUpnpBandwidth() As DataGatherInstruction
-			Dim tmpReturnInstruction As New DataGatherInstruction With {.InstructionType = IDataGatherInstruction.InstructionTypes.UpnpBandwidth}
-			Return tmpReturnInstruction
+			Return New DataGatherInstruction With {.InstructionType = IDataGatherInstruction.InstructionTypes.UpnpBandwidth}
 		End Function
 
 		''' <summary>
